@@ -133,16 +133,6 @@ Public MustInherit Class AddInTest
         Empty()
     End Sub
 
-    Protected Class RibbonControl
-        Implements IRibbonControl
-
-        Public Sub New(ByVal id As String)
-            Me.Id = id
-        End Sub
-
-        Public ReadOnly Property Id As String Implements IRibbonControl.Id
-    End Class
-
     Protected Class RibbonUI
         Implements IRibbonUI
 

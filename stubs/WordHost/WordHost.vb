@@ -113,16 +113,6 @@ Module WordHost
         End If
     End Sub
 
-    Private Class RibbonControl
-        Implements IRibbonControl
-
-        Public Sub New(ByVal id As String)
-            Me.Id = id
-        End Sub
-
-        Public ReadOnly Property Id As String Implements IRibbonControl.Id
-    End Class
-
     Private Class RibbonUI
         Implements IRibbonUI
 
