@@ -100,12 +100,6 @@ Namespace Microsoft.Office.Interop.Word
             Return added
         End Function
 
-        Public ReadOnly Property Count As Integer
-            Get
-                Return items.Count
-            End Get
-        End Property
-
         Public Function GetEnumerator() As IEnumerator(Of Comment) Implements IEnumerable(Of Comment).GetEnumerator
             Return items.GetEnumerator()
         End Function
