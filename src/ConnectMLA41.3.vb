@@ -509,7 +509,7 @@ Partial Public Class ConnectMLA41
         Dim firstComment As Word.Comment 'this particular comment
 
         CommentObjectCol = applicationObject.Selection.Comments 'get all of the comments in the selected text
-        firstComment = CommentObjectCol.Add(applicationObject.Selection.Range, "If the regular verb ends in -e remove the -e and add -ing to from the present participle (e.g., fry-frying).") 'add a new comment here
+        firstComment = CommentObjectCol.Add(applicationObject.Selection.Range, "If the regular verb ends in -e remove the -e and add -ing to from the present participle (e.g., make-making).") 'add a new comment here
 
     End Sub
 
@@ -555,7 +555,7 @@ Partial Public Class ConnectMLA41
         CommentObjectCol = applicationObject.Selection.Comments 'get all of the comments in the selected text
         ' The trailing space is part of the literal and is stored at the end of the comment text
         ' as written.
-        firstComment = CommentObjectCol.Add(applicationObject.Selection.Range, "If the regular verb of two or more syllables ends in an unstressed consonant-vowel-consonant combination add -ing to form the present participle (e.g., refer-referring). ") 'add a new comment here
+        firstComment = CommentObjectCol.Add(applicationObject.Selection.Range, "If the regular verb of two or more syllables ends in an unstressed consonant-vowel-consonant combination add -ing to form the present participle (e.g., visit-visiting). ") 'add a new comment here
 
     End Sub
 

@@ -43,7 +43,7 @@ Partial Public Class ConnectMLA41
         Dim Myrange As Microsoft.Office.Interop.Word.Range
         MYreview = applicationObject.Selection.Comments
         Myrange = applicationObject.Selection.Range
-        MYreview.Add(Myrange, "The pronoun is feminine and refers to a masculine noun. The noun and pronoun should be in agreement.")
+        MYreview.Add(Myrange, "The pronoun is masculine and refers to a feminine noun. The noun and pronoun should be in agreement.")
     End Sub
 
     Public Sub PronounisMasculineindefinite(ByVal control As Microsoft.Office.Core.IRibbonControl)
@@ -368,7 +368,7 @@ Partial Public Class ConnectMLA41
         Dim Myrange As Microsoft.Office.Interop.Word.Range
         MYreview = applicationObject.Selection.Comments
         Myrange = applicationObject.Selection.Range
-        MYreview.Add(Myrange, "Use reflexive pronouns when you want to emphasize that the subject of the sentence does an action to him- or herself. For third person singular use we-ourselves. The noun and pronoun should be in agreement.")
+        MYreview.Add(Myrange, "Use reflexive pronouns when you want to emphasize that the subject of the sentence does an action to him- or herself. For first person plural use we-ourselves. The noun and pronoun should be in agreement.")
     End Sub
 
     Public Sub ReflexiveSecondPersonplural(ByVal control As Microsoft.Office.Core.IRibbonControl)

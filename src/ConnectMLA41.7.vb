@@ -258,7 +258,7 @@ Partial Public Class ConnectMLA41 : Implements Extensibility.IDTExtensibility2, 
     End Sub
     Public Sub ParagraphTypeCompareContrastTransitionSimilarities(ByVal control As Microsoft.Office.Core.IRibbonControl)
         Dim comm As Word.Comments = applicationObject.Selection.Comments
-        comm.Add(applicationObject.Selection.Range, "Transitional phrases or words that emphasize similarities (e.g., at the same time, in the same way, and similarly) are effective in classification paragraphs.")
+        comm.Add(applicationObject.Selection.Range, "Transitional phrases or words that emphasize similarities (e.g., at the same time, in the same way, and similarly) are effective in compare-contrast paragraphs.")
     End Sub
     Public Sub ParagraphTypeCompareContrastTransitionDifferences(ByVal control As Microsoft.Office.Core.IRibbonControl)
         Dim comm As Word.Comments = applicationObject.Selection.Comments

@@ -503,9 +503,8 @@ Partial Public Class ConnectMLA41
     End Sub
 
     ''' <summary>
-    ''' Of all the callbacks, this is the only one that names a gender mismatch. Its text is fixed
-    ''' to a feminine pronoun referring to a masculine noun, so it applies only in that one
-    ''' direction.
+    ''' Its text is fixed to a feminine pronoun referring to a masculine noun, so it applies only
+    ''' in that one direction; PronounisMasculinefeminine covers the other.
     ''' </summary>
     Public Sub PronounisFemininemasculine(ByVal control As Microsoft.Office.Core.IRibbonControl)
         With applicationObject.Selection

@@ -53,6 +53,23 @@ Public Class RibbonTests
     End Sub
 
     <Fact>
+    Public Sub ButtonTextsAgreeWithTheCaseTheyName()
+        Dim addIn = ConnectInTrial()
+        Dim buttons = Markup(addIn).Descendants(Ui & "button")
+
+        For Each id In {"endine", "vowelconsvowelunstressed", "PronounisMasculinefeminine", "ParagraphTypeCompareContrastTransitionSimilarities"}
+            Click(addIn, buttons.Single(Function(b) b.@id = id))
+        Next
+
+        Assert.Equal({
+            "If the regular verb ends in -e remove the -e and add -ing to from the present participle (e.g., make-making).",
+            "If the regular verb of two or more syllables ends in an unstressed consonant-vowel-consonant combination add -ing to form the present participle (e.g., visit-visiting). ",
+            "The pronoun is masculine and refers to a feminine noun. The noun and pronoun should be in agreement.",
+            "Transitional phrases or words that emphasize similarities (e.g., at the same time, in the same way, and similarly) are effective in compare-contrast paragraphs."},
+            Word.ActiveDocument.Comments.Select(Function(c) c.Text))
+    End Sub
+
+    <Fact>
     Public Sub LoadImageServesTheImagesTheRibbonNames()
         Dim addIn = Connect()
         Dim names = Markup(addIn).Descendants().Select(Function(e) e.@image).Where(Function(name) name IsNot Nothing).Distinct().ToList()
