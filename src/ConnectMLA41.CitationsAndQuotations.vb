@@ -7,9 +7,6 @@ Imports Microsoft.Office.Interop.Word
 Imports CustomComments
 
 Partial Public Class ConnectMLA41
-    Implements Extensibility.IDTExtensibility2
-    Implements Office.IRibbonExtensibility
-    Implements IComments
 
 
 #Region "Ribbon Callbacks"

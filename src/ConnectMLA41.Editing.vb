@@ -7,9 +7,6 @@ Imports Microsoft.Office.Interop.Word
 Imports CustomComments
 
 Partial Public Class ConnectMLA41
-    Implements Extensibility.IDTExtensibility2
-    Implements Microsoft.Office.Core.IRibbonExtensibility
-    Implements CustomComments.IComments 'this line of code implements the IComments interface
 
     'the following set of methods add comments to the users' documents
 

@@ -5,9 +5,6 @@ Imports Word = Microsoft.Office.Interop.Word
 Imports CustomComments
 Imports System.Windows.Forms
 Partial Public Class ConnectMLA41
-    Implements Extensibility.IDTExtensibility2
-    Implements IRibbonExtensibility
-    Implements CustomComments.IComments
 
 #Region "Member Variables"
 

@@ -9,7 +9,7 @@ Imports CustomComments
 Imports MLAComments4.BracketCheck
 Imports System.Text.RegularExpressions
 
-Partial Public Class ConnectMLA41 : Implements Extensibility.IDTExtensibility2, CustomComments.IComments, Microsoft.Office.Core.IRibbonExtensibility
+Partial Public Class ConnectMLA41
 	
 #Region "Paragraph Tab"
     'The following macros are for the Paragraph tab

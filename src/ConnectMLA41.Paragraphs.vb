@@ -5,7 +5,6 @@ Imports Microsoft.Office.Interop.Word
 Imports Microsoft.Office.Interop
 
 Partial Public Class ConnectMLA41
-    Implements IDTExtensibility2, Microsoft.Office.Core.IRibbonExtensibility, CustomComments.IComments
     ''' <summary>
     ''' Office finds ribbon callbacks by name through the onAction binding. The name, including its
     ''' spelling as written here, the Public access and the single IRibbonControl parameter must all

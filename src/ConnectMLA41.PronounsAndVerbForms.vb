@@ -3,8 +3,6 @@ Imports Microsoft.Office.Core
 Imports CustomComments
 
 Partial Public Class ConnectMLA41
-    Implements Extensibility.IDTExtensibility2, CustomComments.IComments
-    Implements IRibbonExtensibility
 
 #Region "Comments"
     ''' <summary>

@@ -6,9 +6,6 @@ Imports CustomComments
 Imports System.Reflection
 
 Partial Public Class ConnectMLA41
-    Implements Extensibility.IDTExtensibility2
-    Implements Microsoft.Office.Core.IRibbonExtensibility
-    Implements CustomComments.IComments
 
 
     'Style Ribbon Content

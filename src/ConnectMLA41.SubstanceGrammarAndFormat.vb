@@ -5,9 +5,6 @@ Imports System.Runtime.InteropServices
 
 
 Partial Public Class ConnectMLA41
-    Implements Extensibility.IDTExtensibility2
-    Implements office.IRibbonExtensibility
-    Implements CustomComments.IComments
 
     '************************************************
     '

@@ -10,7 +10,6 @@ Imports System.Drawing
 Imports Microsoft.Office.Core
 
 Partial Public Class ConnectMLA41
-    Implements Extensibility.IDTExtensibility2, CustomComments.IComments, IRibbonExtensibility
 
 #Region "Tables/Figures Chapter"
 
